@@ -1,0 +1,154 @@
+Public Class frmMain
+
+    'frmMain.vb === 메인 폼 ==='
+
+    Private Sub Rab330_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rab330.CheckedChanged
+
+        If Rab330.Checked = True Then
+            ' This grade is not in the list, so it passes the empty-grade check in BtnPlay_Click
+            ' while SelectedIndex stays -1.
+            CobLevel.Text = "솔미키"
+            CobLevel.Enabled = False
+        ElseIf Rab330.Checked = False Then
+            CobLevel.Text = ""
+            CobLevel.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub Rab270_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rab270.CheckedChanged
+
+        If Rab270.Checked = True Then
+            CobLevel.Text = "롤로팬서"
+            CobLevel.Enabled = False
+        ElseIf Rab270.Checked = False Then
+            CobLevel.Text = ""
+            CobLevel.Enabled = True
+        End If
+
+    End Sub
+
+
+    Private Sub BtnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlay.Click
+
+        '변수 선언부
+        Dim Numgo As String = txtGoNum.Text
+        Dim d1 As Double
+        Dim d2 As Double
+        Dim s As String
+        Dim s2 As String
+
+        Dim Numnow As String = txtNowUpNum.Text
+        Dim numresult As Integer
+
+
+        'Exception Error
+        If Val(Numgo) <= 0 Then
+
+            MsgBox("캐릭터 수는 1 이상이여야 합니다.")
+            Exit Sub
+
+        ElseIf Val(Numnow) >= Val(CobHopeUp.Text) Then
+
+            MsgBox("희망 초월 단계는 현재 단계 보다 높아야 합니다.")
+            Exit Sub
+
+        ElseIf CobHopeUp.Text = "" Then
+
+            MsgBox("희망 초월 단계를 확인해주세요.")
+            Exit Sub
+
+        ElseIf CobKind.Text = "" Then
+
+            MsgBox("아이템 종류를 확인해주세요.")
+            Exit Sub
+
+        ElseIf CobLevel.Text = "" Then
+
+            MsgBox("아이템 등급을 확인해주세요.")
+            Exit Sub
+
+        ElseIf CobToken.Text = "" Then
+
+            MsgBox("토큰 소지 여부를 확인해 주세요.")
+            Exit Sub
+
+        ElseIf Val(Numnow) < 0 Or Val(Numnow) >= 11 Then
+
+            MsgBox("초월 단계는 0~10의 범위입니다.")
+            txtNowUpNum.Text = ""
+            txtNowUpNum.Focus()
+            Exit Sub
+        End If
+
+
+        'Action
+        d1 = Val(Numgo) / 10
+
+        ' CobToken is sorted, so index 0 is 미적용 and index 1 doubles the rate. For example, 4
+        ' characters give 0.4 a day, or 0.8 with the token.
+        If CobToken.SelectedIndex = 0 Then
+
+            labGetDay.Text = d1
+
+        ElseIf CobToken.SelectedIndex = 1 Then
+
+            labGetDay.Text = d1 * 2
+
+        End If
+
+
+        If Rab330.Checked = True Then
+
+            Mod330.Main330()
+
+        ElseIf Rab315.Checked = True Then
+
+            ' The sorted list puts 보라색 at index 0 and 빨간색 at index 1.
+            If CobLevel.SelectedIndex = 0 Then
+                Mod315P.Main315P()
+            ElseIf CobLevel.SelectedIndex = 1 Then
+                Mod315R.Main315R()
+            End If
+
+        ElseIf Rab270.Checked = True Then
+
+            Mod270.Main270()
+
+        End If
+
+
+        ' This must stay after the item branch above, because the needed total is read from labels
+        ' rather than computed here.
+        s = labLastUp.Text
+        s2 = labUpResult.Text
+        numresult = Val(s) - Val(s2)
+
+        labNeedNum.Text = numresult
+        d2 = numresult / Val(labGetDay.Text)
+
+        ' Rounds a fractional day count up. For example, 25 stones at 0.3 a day gives 83.33, shown
+        ' as 84.
+        If d2 > Int(numresult / Val(labGetDay.Text)) And d2 < Int(numresult / Val(labGetDay.Text)) + 1 Then
+
+            labNeedDay.Text = Int(d2 + 1)
+
+        Else
+            labNeedDay.Text = Int(d2)
+        End If
+
+
+    End Sub
+
+    Private Sub BtnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnd.Click
+
+        Dim result As Integer = MsgBox("정말로 종료하십니까? 데이터는 저장되지 않습니다.", MsgBoxStyle.OkCancel, "프로그램 종료")
+
+        ' 1 is the value of MsgBoxResult.Ok.
+        If result = 1 Then
+            Me.Close()
+        End If
+
+    End Sub
+
+End Class
