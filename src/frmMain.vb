@@ -48,27 +48,27 @@ Public Class frmMain
             MsgBox("캐릭터 수는 1 이상이여야 합니다.")
             Exit Sub
 
-        ElseIf Val(Numnow) >= Val(CobHopeUp.Text) Then
+        ElseIf CobHopeUp.Text <> "" And Val(Numnow) >= Val(CobHopeUp.Text) Then
 
             MsgBox("희망 초월 단계는 현재 단계 보다 높아야 합니다.")
             Exit Sub
 
-        ElseIf CobHopeUp.Text = "" Then
+        ElseIf CobHopeUp.Text = "" Or CobHopeUp.SelectedIndex = -1 Then
 
             MsgBox("희망 초월 단계를 확인해주세요.")
             Exit Sub
 
-        ElseIf CobKind.Text = "" Then
+        ElseIf CobKind.Text = "" Or CobKind.SelectedIndex = -1 Then
 
             MsgBox("아이템 종류를 확인해주세요.")
             Exit Sub
 
-        ElseIf CobLevel.Text = "" Then
+        ElseIf CobLevel.Text = "" Or (Rab315.Checked And CobLevel.SelectedIndex = -1) Then
 
             MsgBox("아이템 등급을 확인해주세요.")
             Exit Sub
 
-        ElseIf CobToken.Text = "" Then
+        ElseIf CobToken.Text = "" Or CobToken.SelectedIndex = -1 Then
 
             MsgBox("토큰 소지 여부를 확인해 주세요.")
             Exit Sub

@@ -84,6 +84,16 @@ Public Class FrmMainTests
     <Fact>
     Public Sub InvalidInputStopsWithAMessage()
         frmMain.Rab315.Checked = True
+        ' Text typed into a list box that matches none of its entries.
+        For Each box As ComboBox In {frmMain.CobToken, frmMain.CobLevel, frmMain.CobKind, frmMain.CobHopeUp}
+            frmMain.CobLevel.SelectedIndex = 0
+            Enter("4", 0, 0, "3", 5)
+            box.SelectedIndex = -1
+            box.Text = "08"
+            Dim before As String() = Results()
+            Assert.True(ClickAndAnswer(frmMain.BtnPlay, DialogResult.OK), box.Name)
+            Assert.Equal(before, Results())
+        Next
         frmMain.CobLevel.SelectedIndex = 0
         For Each entry As String() In {({"0", "3"}), ({"4", "6"}), ({"4", "-1"})}
             Enter(entry(0), 0, 0, entry(1), 5)
