@@ -33,13 +33,13 @@ Public Class frmMain
 
         '변수 선언부
         Dim Numgo As String = txtGoNum.Text
-        Dim d1 As Double
-        Dim d2 As Double
+        Dim getDay As Double
+        Dim needDay As Double
         Dim s As String
         Dim s2 As String
 
         Dim Numnow As String = txtNowUpNum.Text
-        Dim numresult As Integer
+        Dim needNum As Integer
 
 
         'Exception Error
@@ -83,17 +83,17 @@ Public Class frmMain
 
 
         'Action
-        d1 = Val(Numgo) / 10
+        getDay = Val(Numgo) / 10
 
         ' CobToken is sorted, so index 0 is 미적용 and index 1 doubles the rate. For example, 4
         ' characters give 0.4 a day, or 0.8 with the token.
         If CobToken.SelectedIndex = 0 Then
 
-            labGetDay.Text = d1
+            labGetDay.Text = getDay
 
         ElseIf CobToken.SelectedIndex = 1 Then
 
-            labGetDay.Text = d1 * 2
+            labGetDay.Text = getDay * 2
 
         End If
 
@@ -122,19 +122,19 @@ Public Class frmMain
         ' rather than computed here.
         s = labLastUp.Text
         s2 = labUpResult.Text
-        numresult = Val(s) - Val(s2)
+        needNum = Val(s) - Val(s2)
 
-        labNeedNum.Text = numresult
-        d2 = numresult / Val(labGetDay.Text)
+        labNeedNum.Text = needNum
+        needDay = needNum / Val(labGetDay.Text)
 
         ' Rounds a fractional day count up. For example, 25 stones at 0.3 a day gives 83.33, shown
         ' as 84.
-        If d2 > Int(numresult / Val(labGetDay.Text)) And d2 < Int(numresult / Val(labGetDay.Text)) + 1 Then
+        If needDay > Int(needNum / Val(labGetDay.Text)) And needDay < Int(needNum / Val(labGetDay.Text)) + 1 Then
 
-            labNeedDay.Text = Int(d2 + 1)
+            labNeedDay.Text = Int(needDay + 1)
 
         Else
-            labNeedDay.Text = Int(d2)
+            labNeedDay.Text = Int(needDay)
         End If
 
 
