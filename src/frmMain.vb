@@ -35,8 +35,6 @@ Public Class frmMain
         Dim Numgo As String = txtGoNum.Text
         Dim getDay As Double
         Dim needDay As Double
-        Dim s As String
-        Dim s2 As String
 
         Dim Numnow As String = txtNowUpNum.Text
         Dim needNum As Integer
@@ -120,9 +118,7 @@ Public Class frmMain
 
         ' This must stay after the item branch above, because the needed total is read from labels
         ' rather than computed here.
-        s = labLastUp.Text
-        s2 = labUpResult.Text
-        needNum = Val(s) - Val(s2)
+        needNum = Val(labLastUp.Text) - Val(labUpResult.Text)
 
         labNeedNum.Text = needNum
         needDay = needNum / Val(labGetDay.Text)
