@@ -138,10 +138,7 @@ Public Class frmMain
 
     Private Sub BtnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEnd.Click
 
-        Dim result As Integer = MsgBox("정말로 종료하십니까? 데이터는 저장되지 않습니다.", MsgBoxStyle.OkCancel, "프로그램 종료")
-
-        ' 1 is the value of MsgBoxResult.Ok.
-        If result = 1 Then
+        If MsgBox("정말로 종료하십니까? 데이터는 저장되지 않습니다.", MsgBoxStyle.OkCancel, "프로그램 종료") = MsgBoxResult.Ok Then
             Me.Close()
         End If
 
