@@ -1,7 +1,5 @@
 Public Class frmMain
 
-    'frmMain.vb === 메인 폼 ==='
-
     Private Sub Rab330_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rab330.CheckedChanged
 
         If Rab330.Checked = True Then
