@@ -155,7 +155,7 @@ Module Mod270
     ''' for level 0.
     ''' </summary>
     Public Sub Hope_Shiled()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "3"
             Case 1
@@ -180,7 +180,7 @@ Module Mod270
     End Sub
 
     Public Sub Hope_SWeapon()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "3"
             Case 1
@@ -209,7 +209,7 @@ Module Mod270
     ''' changes here, the matching entry there must change too.
     ''' </summary>
     Public Sub Hope_TwoHand()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "5"
             Case 1
@@ -234,7 +234,7 @@ Module Mod270
     End Sub
 
     Public Sub Hope_OneHand()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "4"
             Case 1

@@ -163,7 +163,7 @@ Module Mod315P
     ''' 12, the same as level 3. Both tables have to change together.
     ''' </summary>
     Public Sub Hope_Shiled()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "3"
             Case 1
@@ -188,7 +188,7 @@ Module Mod315P
     End Sub
 
     Public Sub Hope_SWeapon()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "3"
             Case 1
@@ -216,7 +216,7 @@ Module Mod315P
     ''' For example, current level 3 gives 20 and target index 5 (level 6) gives 78.
     ''' </summary>
     Public Sub Hope_TwoHand()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "4"
             Case 1
@@ -241,7 +241,7 @@ Module Mod315P
     End Sub
 
     Public Sub Hope_OneHand()
-        Select Case Val(HopeUp)
+        Select Case HopeUp
             Case 0
                 frmMain.labLastUp.Text = "4"
             Case 1

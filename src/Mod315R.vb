@@ -163,7 +163,7 @@ Public Sub Hope_Shiled()
     
             ' With no target chosen, SelectedIndex is -1, which matches no case and leaves
             ' labLastUp unchanged.
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "3"
             Case Is = 1
@@ -188,7 +188,7 @@ Public Sub Hope_Shiled()
 End Sub
 Public Sub Hope_SWeapon()
     
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "3"
             Case Is = 1
@@ -213,7 +213,7 @@ Public Sub Hope_SWeapon()
 End Sub
 Public Sub Hope_TwoHand()
     
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "5"
             Case Is = 1
@@ -238,7 +238,7 @@ Public Sub Hope_TwoHand()
 End Sub
 Public Sub Hope_OneHand()
     
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "4"
             Case Is = 1

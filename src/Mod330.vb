@@ -159,7 +159,7 @@ End Sub
 Public Sub Hope_Shiled()
     
             ' An unselected target (-1) matches no case, so labLastUp keeps its previous text.
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "3"
             Case Is = 1
@@ -184,7 +184,7 @@ Public Sub Hope_Shiled()
 End Sub
 Public Sub Hope_SWeapon()
     
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "3"
             Case Is = 1
@@ -209,7 +209,7 @@ Public Sub Hope_SWeapon()
 End Sub
 Public Sub Hope_TwoHand()
     
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "5"
             Case Is = 1
@@ -234,7 +234,7 @@ Public Sub Hope_TwoHand()
 End Sub
 Public Sub Hope_OneHand()
     
-            Select Case Val(HopeUp)
+            Select Case HopeUp
             Case Is = 0
                 frmMain.labLastUp.Text = "4"
             Case Is = 1
